@@ -63,4 +63,5 @@ Partial Class Form1
     Friend WithEvents Label_Limet1 As Label
     Friend WithEvents Panel_box3 As Panel
     Friend WithEvents Label_box2 As Label
+    Friend WithEvents Label_solbetia As Label
 End Class

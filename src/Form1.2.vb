@@ -6,6 +6,55 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
+    Private Sub Delay(ByVal DelaySecond As Integer)
+        Dim DelayEnd As DateTime = DateTime.Now.AddSeconds(DelaySecond)
+        While DateTime.Now < DelayEnd
+            Application.DoEvents()
+            Thread.Sleep(50)
+        End While
+    End Sub
+
+    Private Sub INI_Read()
+        Dim ArrayINI() As String = IO.File.ReadAllLines(MyINIFilePath)
+        myCodeName = ArrayINI(0)
+        MySaveFolderTarGet(1) = ArrayINI(1)
+        MySaveFolderTarGet(2) = ArrayINI(2)
+        MySaveFolderTarGet(3) = ArrayINI(3)
+        MySaveFolderTarGetCount = ArrayINI(4)
+        Robocopy_MOT = ArrayINI(5)
+        Robocopy_MAXLAD_MAXAGE = ArrayINI(6)
+        myTimeSpanCount = ArrayINI(7)
+    End Sub
+
+    Private Sub PG_RUN_Level_10()
+
+        Label_INFO.Text = "Setting Read"
+        INI_Read()
+
+        'client txt : 10 line
+        TargetReadTxtcount = 0
+        Dim ClientFiles() As String = IO.Directory.GetFiles(MyFolderClientPath, "*.txt")
+        System.Array.Sort(ClientFiles, StringComparer.Ordinal)
+        For Each ClientFile As String In ClientFiles
+            Dim ClientTxt() As String = IO.File.ReadAllLines(ClientFile)
+            For txt_line = 0 To 9
+                array(TargetReadTxtcount) = If(txt_line < ClientTxt.Length, ClientTxt(txt_line), "")
+                TargetReadTxtcount = TargetReadTxtcount + 1
+            Next
+        Next
+        TextBox_log.AppendText(vbCrLf & DateTime.Now.ToString("HH:mm:ss") & " ▶ Client : " & TargetReadTxtcount / 10)
+
+        'save folder : 1 line a client
+        Dim FolderINI As New List(Of String)
+        If IO.File.Exists(MyINIFileFolderPath) Then FolderINI.AddRange(IO.File.ReadAllLines(MyINIFileFolderPath))
+        For File_Copy_now = FolderINI.Count * 10 To TargetReadTxtcount - 10 Step 10
+            FolderINI.Add(array(File_Copy_now + 6))
+        Next
+        IO.File.WriteAllLines(MyINIFileFolderPath, FolderINI)
+
+        PG_RUN_Level = 50
+    End Sub
+
     Private Sub PG_RUN_Level_50()
 
         LoopTimer1.Stop()
@@ -37,7 +86,7 @@ Partial Public Class Form1
                 mynumgobi = ""
             End If
             Dim mynetuse As String = "net use " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & mynumgobi & Chr(34) & " " & TargetPcPW & " /user:" & TargetPcID & " /persistent:yes"
-            Dim myicacls As String = "/c icacls " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & mynumgobi & Chr(34) & " >" & MyFolderPath & "\icacls_" & TargetPcComputerName & ".txt"
+            Dim myicacls As String = "/c icacls " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & mynumgobi & Chr(34) & " >" & Chr(34) & MyFolderPath & "\icacls_" & TargetPcComputerName & ".txt" & Chr(34)
 
             endpinfo.UseShellExecute = True
             endpinfo.CreateNoWindow = True
@@ -155,7 +204,7 @@ Partial Public Class Form1
 
                     Label_INFO.Text = "Clean Snap Shot : " & TargetPcComputerName
 
-                    delFolder = "/c rd " & TxtFolderNametoguChange & " /s /q"
+                    delFolder = "/c rd " & Chr(34) & TxtFolderNametoguChange & Chr(34) & " /s /q"
 
                     endpinfo_cmd1.UseShellExecute = True
                     endpinfo_cmd1.CreateNoWindow = True
@@ -176,7 +225,7 @@ Partial Public Class Form1
                     Label_INFO.Text = "Modify Snap Shot : " & TargetPcComputerName
 
 
-                    Dim _1selcomand2 As String = "/c ren " & TxtFolderNametoguChange & " " & SnapShotname_onchange
+                    Dim _1selcomand2 As String = "/c ren " & Chr(34) & TxtFolderNametoguChange & Chr(34) & " " & SnapShotname_onchange
 
                     endpinfo_cmd1.UseShellExecute = True
                     endpinfo_cmd1.CreateNoWindow = True
@@ -253,7 +302,7 @@ Partial Public Class Form1
 
                         Label_INFO.Text = "Modify Snap Shot : " & TargetPcComputerName
 
-                        Dim _1selcomand2 As String = "/c ren " & TxtFolderNametoguChange & " " & SnapShotname_onchange1
+                        Dim _1selcomand2 As String = "/c ren " & Chr(34) & TxtFolderNametoguChange & Chr(34) & " " & SnapShotname_onchange1
 
                         endpinfo_cmd1.UseShellExecute = True
                         endpinfo_cmd1.CreateNoWindow = True
@@ -273,7 +322,7 @@ Partial Public Class Form1
 
                         Label_INFO.Text = "Clean Snap Shot : " & TargetPcComputerName
 
-                        Dim delFolder As String = "/c rd " & TxtFolderNametoguChange & " /s /q"
+                        Dim delFolder As String = "/c rd " & Chr(34) & TxtFolderNametoguChange & Chr(34) & " /s /q"
 
                         endpinfo_cmd1.UseShellExecute = True
                         endpinfo_cmd1.CreateNoWindow = True
@@ -429,6 +478,20 @@ Partial Public Class Form1
             Application.Restart()
         End If
 
+    End Sub
+
+    Private Sub PG_RUN_Level_70()
+        If StartTime = Nothing Then StartTime = DateTime.Now
+        RunTime = DateTime.Now
+        myTimeSpan = RunTime - StartTime
+        Label_INFO.Text = "Copy Check Wait"
+        Label_mySpanTimeCount.Text = Math.Ceiling(myTimeSpanCount * 10 - myTimeSpan.TotalMinutes)
+        Label_mySpanTimeCount.Visible = True
+        If myTimeSpan.TotalMinutes >= myTimeSpanCount * 10 Then
+            StartTime = Nothing
+            Label_mySpanTimeCount.Visible = False
+            PG_RUN_Level = 10
+        End If
     End Sub
 
 End Class

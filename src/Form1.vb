@@ -179,12 +179,250 @@ Partial Public Class Form1
     'retry copy tiem
     Dim CopyRetryTiem As Integer = 30
 
+    'Folderini.txt : save folder a client
+    Dim MyINIFileFolderList() As String
+
     ''' <summary>
     ''' Field initializers run before InitializeComponent. The paths, arrays and random value above
     ''' already exist when the controls are created.
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If Not MyFolder.Exists Then MyFolder.Create()
+        If Not MyFolderClient.Exists Then MyFolderClient.Create()
+        If Not MyFolderLog.Exists Then MyFolderLog.Create()
+        If Not MyFolderFile.Exists Then MyFolderFile.Create()
+
+        Label_PG_VER.Text = "Ver " & PG_VER
+        Try
+            For Each MyIP As System.Net.IPAddress In System.Net.Dns.GetHostAddresses(System.Net.Dns.GetHostName())
+                If MyIP.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork Then Label_Myip.Text = "IP : " & MyIP.ToString()
+            Next
+        Catch ex As Exception
+        End Try
+        Label_nowTime.Text = DateTime.Now.ToString("yyyy-MM-dd HH:mm")
+        Panel_Foot.Visible = True
+        Label_PG_RunL.Visible = True
+
+        If IO.File.Exists(MyINIFilePath) Then
+            INI_Read()
+            GroupBox_View(GroupBox1)
+            LoopTimer1.Start()
+        Else
+            PG_Frist_install = True
+            Label_ini_info.Text = "코드와 저장폴더를 입력해 주세요."
+            Label_Plus_View()
+            GroupBox_View(GroupBox2)
+        End If
+    End Sub
+
+    Private Sub GroupBox_View(ByVal MyGroupBox As GroupBox)
+        For Each BoxView As GroupBox In {GroupBox1, GroupBox2, GroupBox3, GroupBox4, GroupBox5}
+            BoxView.Visible = False
+        Next
+        MyGroupBox.Location = New Point(0, 0)
+        MyGroupBox.Visible = True
+        Me.ClientSize = MyGroupBox.Size
+    End Sub
+
+    Private Sub LoopTimer1_Tick(sender As Object, e As EventArgs) Handles LoopTimer1.Tick
+        Label_PG_RunL.Text = "Run Level : " & PG_RUN_Level
+        Label_nowTime.Text = DateTime.Now.ToString("yyyy-MM-dd HH:mm")
+        Select Case PG_RUN_Level
+            Case 10 : PG_RUN_Level_10()
+            Case 50 : PG_RUN_Level_50()
+            Case 52 : PG_RUN_Level_52()
+            Case 55 : PG_RUN_Level_55()
+            Case 60 : PG_RUN_Level_60()
+            Case 70 : PG_RUN_Level_70()
+        End Select
+    End Sub
+
+    Private Sub Panel_box1_Move_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel_box1_Move.MouseDown, Panel_box2_Move.MouseDown, Panel_box3_Move.MouseDown, Panel_box4_Move.MouseDown, Panel_box5_Move.MouseDown
+        myMouse_x = Control.MousePosition.X - Me.Left
+        myMouse_y = Control.MousePosition.Y - Me.Top
+    End Sub
+
+    Private Sub Panel_box1_Move_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel_box1_Move.MouseMove, Panel_box2_Move.MouseMove, Panel_box3_Move.MouseMove, Panel_box4_Move.MouseMove, Panel_box5_Move.MouseMove
+        If e.Button = MouseButtons.Left Then
+            MousePointMove = Control.MousePosition
+            MousePointMove.Offset(-myMouse_x, -myMouse_y)
+            Me.Location = MousePointMove
+        End If
+    End Sub
+
+    Private Sub Panel_box1_Click(sender As Object, e As EventArgs) Handles Panel_box1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Panel_box2_Click(sender As Object, e As EventArgs) Handles Panel_box2.Click, Panel_box3.Click, Panel_box4.Click, Panel_box5.Click
+        GroupBox_View(GroupBox1)
+    End Sub
+
+    'Server 환경 수정
+    Private Sub Label_Plus_View()
+        Label_2.Visible = MySaveFolderTarGetCount >= 2
+        TextBox2.Visible = MySaveFolderTarGetCount >= 2
+        Label_3.Visible = MySaveFolderTarGetCount = 3
+        TextBox3.Visible = MySaveFolderTarGetCount = 3
+        Label_Plus1.Visible = MySaveFolderTarGetCount = 1
+        Label_Plus2.Visible = MySaveFolderTarGetCount = 2
+        Label_Plus3.Visible = MySaveFolderTarGetCount = 3
+    End Sub
+
+    Private Sub Label_Plus1_Click(sender As Object, e As EventArgs) Handles Label_Plus1.Click, Label_Plus2.Click
+        MySaveFolderTarGetCount = MySaveFolderTarGetCount + 1
+        Label_Plus_View()
+    End Sub
+
+    Private Sub Label_Plus3_Click(sender As Object, e As EventArgs) Handles Label_Plus3.Click
+        MySaveFolderTarGetCount = 2
+        TextBox3.Text = ""
+        Label_Plus_View()
+    End Sub
+
+    Private Sub TextBox1_Click(sender As Object, e As EventArgs) Handles TextBox1.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then TextBox1.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    Private Sub TextBox2_Click(sender As Object, e As EventArgs) Handles TextBox2.Click
+        If FolderBrowserDialog2.ShowDialog() = DialogResult.OK Then TextBox2.Text = FolderBrowserDialog2.SelectedPath
+    End Sub
+
+    Private Sub TextBox3_Click(sender As Object, e As EventArgs) Handles TextBox3.Click
+        If FolderBrowserDialog3.ShowDialog() = DialogResult.OK Then TextBox3.Text = FolderBrowserDialog3.SelectedPath
+    End Sub
+
+    Private Sub INI_Write()
+        IO.File.WriteAllLines(MyINIFilePath, New String() {myCodeName, MySaveFolderTarGet(1), MySaveFolderTarGet(2), MySaveFolderTarGet(3), MySaveFolderTarGetCount, Robocopy_MOT, Robocopy_MAXLAD_MAXAGE, myTimeSpanCount})
+    End Sub
+
+    Private Sub Label_save_box2_Click(sender As Object, e As EventArgs) Handles Label_save_box2.Click
+        If TextBox_Code.Text = "" Or TextBox1.Text = "" Then
+            Label_ini_info.Text = "코드와 저장폴더 1을 입력해 주세요."
+            Exit Sub
+        End If
+        myCodeName = TextBox_Code.Text
+        MySaveFolderTarGet(1) = TextBox1.Text
+        MySaveFolderTarGet(2) = TextBox2.Text
+        MySaveFolderTarGet(3) = TextBox3.Text
+        INI_Write()
+        Label_ini_info.Text = "저장되었습니다."
+        If PG_Frist_install Then
+            PG_Frist_install = False
+            GroupBox_View(GroupBox1)
+            LoopTimer1.Start()
+        End If
+    End Sub
+
+    '설정 메뉴
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        TextBox_PictureBox1.Text = ""
+        Label_box5_info.Text = "패스워드를 입력해 주세요"
+        Label_box5_info.Visible = True
+        TextBox_PictureBox1.Visible = True
+        Button_PictureBox1.Visible = True
+        Panel_box5_list.Visible = False
+        GroupBox_View(GroupBox5)
+    End Sub
+
+    Private Sub Button_PictureBox1_Click(sender As Object, e As EventArgs) Handles Button_PictureBox1.Click
+        If TextBox_PictureBox1.Text <> myCodeName Then
+            Label_box5_info.Text = "패스워드가 틀렸습니다"
+            Exit Sub
+        End If
+        Label_box5_info.Visible = False
+        TextBox_PictureBox1.Visible = False
+        Button_PictureBox1.Visible = False
+        Panel_box5_list.Visible = True
+    End Sub
+
+    Private Sub Label_box5_1_Click(sender As Object, e As EventArgs) Handles Label_box5_1.Click
+        TextBox_Code.Text = myCodeName
+        TextBox1.Text = MySaveFolderTarGet(1)
+        TextBox2.Text = MySaveFolderTarGet(2)
+        TextBox3.Text = MySaveFolderTarGet(3)
+        Label_ini_info.Text = "_"
+        Label_Plus_View()
+        GroupBox_View(GroupBox2)
+    End Sub
+
+    Private Sub Label_box5_2_Click(sender As Object, e As EventArgs) Handles Label_box5_2.Click
+        MyINIFileFolderList = IO.File.ReadAllLines(MyINIFileFolderPath)
+        ListBox1.Items.Clear()
+        For File_Copy_now = 0 To TargetReadTxtcount - 10 Step 10
+            ListBox1.Items.Add(array(File_Copy_now + 1))
+        Next
+        GroupBox_View(GroupBox3)
+    End Sub
+
+    Private Sub Label_box5_3_Click(sender As Object, e As EventArgs) Handles Label_box5_3.Click
+        TextBox4_1.Text = Robocopy_MOT
+        RadioButton1.Checked = Robocopy_MAXLAD_MAXAGE = " /MAXLAD:"
+        RadioButton2.Checked = Not RadioButton1.Checked
+        Dim RadioButton_분() As RadioButton = {RadioButton_10분, RadioButton_20분, RadioButton_30분, RadioButton_40분, RadioButton_50분}
+        RadioButton_분(myTimeSpanCount - 1).Checked = True
+        Label_box4ini_info.Text = "_"
+        GroupBox_View(GroupBox4)
+    End Sub
+
+    Private Sub Label_box5_4_Click(sender As Object, e As EventArgs) Handles Label_box5_4.Click
+        PG_RUN_Level = 52
+        GroupBox_View(GroupBox1)
+    End Sub
+
+    '세부 설정
+    Private Sub Label_save_box4_Click(sender As Object, e As EventArgs) Handles Label_save_box4.Click
+        Dim MyMOT As Integer
+        If Not Integer.TryParse(TextBox4_1.Text, MyMOT) OrElse MyMOT < 1 Then
+            Label_box4ini_info.Text = "1 이상의 숫자(분)로 입력해 주세요."
+            Exit Sub
+        End If
+        Robocopy_MOT = MyMOT
+        Robocopy_MAXLAD_MAXAGE = If(RadioButton2.Checked, " /MAXAGE:", " /MAXLAD:")
+        Dim RadioButton_분() As RadioButton = {RadioButton_10분, RadioButton_20분, RadioButton_30분, RadioButton_40분, RadioButton_50분}
+        For span_count = 1 To 5
+            If RadioButton_분(span_count - 1).Checked Then myTimeSpanCount = span_count
+        Next
+        INI_Write()
+        Label_box4ini_info.Text = "저장되었습니다."
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        For File_Copy_now = 0 To TargetReadTxtcount - 10 Step 10
+            IO.File.Delete(MyFolderPath & "\" & array(File_Copy_now + 1) & "_SNAP.TXT")
+        Next
+        Label_box4ini_info.Text = "다음 확인 때 새로운 스냅샷을 만듭니다."
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        IO.File.Delete(MyINIFilePath)
+        IO.File.Delete(MyINIFileFolderPath)
+        Application.Restart()
+    End Sub
+
+    'Client Save Folder 환경 수정
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
+        Label_b3_1.Text = "컴퓨터 이름 : " & array(ListBox1.SelectedIndex * 10 + 1)
+        Label_b3_2.Text = "공유 폴더 : " & array(ListBox1.SelectedIndex * 10 + 4)
+        Label_b3_3.Text = "공유 상태 : " & array(ListBox1.SelectedIndex * 10 + 7)
+        Label_folder_val.Text = "현재 저장폴더 : " & MyINIFileFolderList(ListBox1.SelectedIndex)
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click, Button4.Click
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
+        Dim MyFolderNum As Integer = CInt(MyINIFileFolderList(ListBox1.SelectedIndex)) + If(sender Is Button3, 1, -1)
+        If MyFolderNum >= 1 And MyFolderNum <= MySaveFolderTarGetCount Then MyINIFileFolderList(ListBox1.SelectedIndex) = MyFolderNum
+        Label_folder_val.Text = "현재 저장폴더 : " & MyINIFileFolderList(ListBox1.SelectedIndex)
+    End Sub
+
+    Private Sub Label_save_box3_Click(sender As Object, e As EventArgs) Handles Label_save_box3.Click
+        IO.File.WriteAllLines(MyINIFileFolderPath, MyINIFileFolderList)
+        Label_folder_val.Text = "저장되었습니다."
     End Sub
 
 End Class
