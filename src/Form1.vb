@@ -255,7 +255,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Panel_box1_Click(sender As Object, e As EventArgs) Handles Panel_box1.Click
-        Me.Close()
+        End
     End Sub
 
     Private Sub Panel_box2_Click(sender As Object, e As EventArgs) Handles Panel_box2.Click, Panel_box3.Click, Panel_box4.Click, Panel_box5.Click
@@ -402,6 +402,7 @@ Partial Public Class Form1
         IO.File.Delete(MyINIFilePath)
         IO.File.Delete(MyINIFileFolderPath)
         Application.Restart()
+        End
     End Sub
 
     'Client Save Folder 환경 수정

@@ -107,8 +107,6 @@ Public Class FormTests
         Assert.Equal(form.GroupBox1.Size, form.ClientSize)
         Assert.Contains("1.6.0.0", form.Label_PG_VER.Text)
         Assert.True(form.LoopTimer1.Enabled)
-        Click(form.Panel_box1)
-        Assert.True(form.IsDisposed)
     End Sub
 
     <Fact>
