@@ -76,8 +76,8 @@ Partial Public Class Form1
 
             TargetPcComputerName = array(net_use_start + 1)
             TargetPcFolderName = array(net_use_start + 4)
-            If array(net_use_start + 8) = "" Then TargetPcID = "NWAutoSync"
-            If array(net_use_start + 9) = "" Then TargetPcPW = "NWAutoSync"
+            If array(net_use_start + 8) = "" Then TargetPcID = "NWAutoSync" Else TargetPcID = array(net_use_start + 8)
+            If array(net_use_start + 9) = "" Then TargetPcPW = "NWAutoSync" Else TargetPcPW = array(net_use_start + 9)
 
             Label_INFO.Text = "Folder Check : " & TargetPcComputerName
             TextBox_log.AppendText(vbCrLf & DateTime.Now.ToString("HH:mm:ss") & " ▶ 네트워크 확인 : " & TargetPcComputerName)
@@ -174,8 +174,8 @@ Partial Public Class Form1
             TargetPcFolderName = array(File_Copy_now + 4)
             TargetShareFolder = array(File_Copy_now + 7)
 
-            If array(File_Copy_now + 8) = "" Then TargetPcID = "NWAutoSync"
-            If array(File_Copy_now + 9) = "" Then TargetPcPW = "NWAutoSync"
+            If array(File_Copy_now + 8) = "" Then TargetPcID = "NWAutoSync" Else TargetPcID = array(File_Copy_now + 8)
+            If array(File_Copy_now + 9) = "" Then TargetPcPW = "NWAutoSync" Else TargetPcPW = array(File_Copy_now + 9)
 
             If TargetShareFolder = "True" Then
 
@@ -257,13 +257,14 @@ Partial Public Class Form1
         Robocopy_MAXAGE = Date.Today.ToString("yyyyMMdd")
 
         For File_Copy_now = 0 To TargetReadTxtcount - 10 Step 10
+            none_update_1st = False
 
             TargetPcComputerName = array(File_Copy_now + 1)
             TargetPcFolderName = array(File_Copy_now + 4)
             TargetShareFolder = array(File_Copy_now + 7)
 
-            If array(File_Copy_now + 8) = "" Then TargetPcID = "NWAutoSync"
-            If array(File_Copy_now + 9) = "" Then TargetPcPW = "NWAutoSync"
+            If array(File_Copy_now + 8) = "" Then TargetPcID = "NWAutoSync" Else TargetPcID = array(File_Copy_now + 8)
+            If array(File_Copy_now + 9) = "" Then TargetPcPW = "NWAutoSync" Else TargetPcPW = array(File_Copy_now + 9)
 
             If TargetShareFolder = "True" Then
 
@@ -410,8 +411,8 @@ Partial Public Class Form1
                 TargetPcFolderName = array(File_Copy_now + 4)
                 TargetShareFolder = array(File_Copy_now + 7)
 
-                If array(File_Copy_now + 8) = "" Then TargetPcID = "NWAutoSync"
-                If array(File_Copy_now + 9) = "" Then TargetPcPW = "NWAutoSync"
+                If array(File_Copy_now + 8) = "" Then TargetPcID = "NWAutoSync" Else TargetPcID = array(File_Copy_now + 8)
+                If array(File_Copy_now + 9) = "" Then TargetPcPW = "NWAutoSync" Else TargetPcPW = array(File_Copy_now + 9)
 
                 If TargetShareFolder = "True" Then
 

@@ -92,6 +92,20 @@ Public Class FormTests
         Assert.True(IO.File.Exists(file), file)
     End Sub
 
+    ' Runs the given steps with a cmd.exe before stubs/ on PATH that notes each command line in cmd.log, then hands it on.
+    Private Shared Sub Spy(run As Action)
+        Directory.CreateDirectory("spy")
+        File.WriteAllText("spy/cmd.exe", "#!/bin/sh" & vbLf & "echo ""$*"" >> cmd.log" & vbLf & "PATH=${PATH#*:} exec cmd.exe ""$@""" & vbLf)
+        Process.Start("chmod", "+x spy/cmd.exe").WaitForExit()
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", IO.Path.GetFullPath("spy") & ":" & path)
+        Try
+            run()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Start_opens_server_settings_without_ini_and_the_status_screen_with_it()
         Dim first = Start()
@@ -115,10 +129,13 @@ Public Class FormTests
         Dim share = Client("PC1", "new.txt", "sub/old.txt")
         File.SetLastWriteTime(Path.Combine(share, "sub/old.txt"), New Date(2020, 1, 1))
         File.SetLastAccessTime(Path.Combine(share, "sub/old.txt"), New Date(2020, 1, 1))
-        Client("PC2")
+        File.WriteAllLines(Path.Combine(Server & "\Client", "PC2.txt"), {"1", "PC2", "", "", "data", "", "1", "True", "kim", "pw2"})
         Dim form = Start()
-        Cycle(form)
+        Spy(Sub() Cycle(form))
 
+        Dim netUse = File.ReadAllLines("cmd.log").Where(Function(line) line.Contains("net use")).ToArray()
+        Assert.Contains("NWAutoSync /user:NWAutoSync", netUse(0))
+        Assert.Contains("pw2 /user:kim", netUse(1))
         Assert.Equal("Warning", form.Label_NetWorkState_info.Text)
         Assert.Contains("정상 1 / 에러 1", form.Label_NetWorkState.Text)
         Dim snapshot = "save1\PC1\" & Locked
@@ -277,18 +294,8 @@ Public Class FormTests
         form.RadioButton_30분.Checked = True
         Click(form.Label_save_box4)
 
-        ' A cmd.exe before stubs/ on PATH notes each command line, then hands it on.
-        Directory.CreateDirectory("spy")
-        File.WriteAllText("spy/cmd.exe", "#!/bin/sh" & vbLf & "echo ""$*"" >> cmd.log" & vbLf & "PATH=${PATH#*:} exec cmd.exe ""$@""" & vbLf)
-        Process.Start("chmod", "+x spy/cmd.exe").WaitForExit()
-        Dim path = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", IO.Path.GetFullPath("spy") & ":" & path)
-        Try
-            form = Start()
-            Cycle(form)
-        Finally
-            Environment.SetEnvironmentVariable("PATH", path)
-        End Try
+        form = Start()
+        Spy(Sub() Cycle(form))
         WaitFor("save1\PC1\UPDATE\" & Today & "/a.txt")
         Assert.Contains(File.ReadAllLines("cmd.log"), Function(line) line.Contains("/MOT:20 /MAXAGE:" & Today))
         Tick(form)
