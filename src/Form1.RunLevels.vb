@@ -81,12 +81,12 @@ Partial Public Class Form1
 
             Label_INFO.Text = "Folder Check : " & TargetPcComputerName
             TextBox_log.AppendText(vbCrLf & DateTime.Now.ToString("HH:mm:ss") & " ▶ 네트워크 확인 : " & TargetPcComputerName)
-            Dim mynumgobi As String = "$"
+            Dim MyHiddenShare As String = "$"
             If array(net_use_start + 0) <> "" Then
-                mynumgobi = ""
+                MyHiddenShare = ""
             End If
-            Dim mynetuse As String = "net use " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & mynumgobi & Chr(34) & " " & TargetPcPW & " /user:" & TargetPcID & " /persistent:yes"
-            Dim myicacls As String = "/c icacls " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & mynumgobi & Chr(34) & " >" & Chr(34) & MyFolderPath & "\icacls_" & TargetPcComputerName & ".txt" & Chr(34)
+            Dim mynetuse As String = "net use " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & MyHiddenShare & Chr(34) & " " & TargetPcPW & " /user:" & TargetPcID & " /persistent:yes"
+            Dim myicacls As String = "/c icacls " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & MyHiddenShare & Chr(34) & " >" & Chr(34) & MyFolderPath & "\icacls_" & TargetPcComputerName & ".txt" & Chr(34)
 
             endpinfo.UseShellExecute = True
             endpinfo.CreateNoWindow = True
@@ -163,10 +163,9 @@ Partial Public Class Form1
         LoopTimer1.Stop()
 
         Dim SnapShotname_onchange As String
-        Dim TxtFolderNameTarGet As String
-        Dim TxtFolderNametoguChange As String
+        Dim SnapShotPath As String
         Dim delFolder As String
-        Dim topat1 As String
+        Dim LockedSnapShotPath As String
 
         For File_Copy_now = 0 To TargetReadTxtcount - 10 Step 10
 
@@ -194,17 +193,16 @@ Partial Public Class Form1
                 Dim exep_cmd1 As New Process
                 Dim endpinfo_cmd1 As New ProcessStartInfo
 
-                TxtFolderNametoguChange = MySaveFolder & "\" & TargetPcComputerName & "\" & "SNAPSHOT"
-                TxtFolderNameTarGet = "SNAPSHOT"
+                SnapShotPath = MySaveFolder & "\" & TargetPcComputerName & "\" & "SNAPSHOT"
 
-                topat1 = MySaveFolder & "\" & TargetPcComputerName & "\SNAPSHOT" & MyPWreName
+                LockedSnapShotPath = MySaveFolder & "\" & TargetPcComputerName & "\SNAPSHOT" & MyPWreName
                 SnapShotname_onchange = "SNAPSHOT" & MyPWreName
 
-                If IO.Directory.Exists(TxtFolderNametoguChange) And IO.Directory.Exists(topat1) Then
+                If IO.Directory.Exists(SnapShotPath) And IO.Directory.Exists(LockedSnapShotPath) Then
 
                     Label_INFO.Text = "Clean Snap Shot : " & TargetPcComputerName
 
-                    delFolder = "/c rd " & Chr(34) & TxtFolderNametoguChange & Chr(34) & " /s /q"
+                    delFolder = "/c rd " & Chr(34) & SnapShotPath & Chr(34) & " /s /q"
 
                     endpinfo_cmd1.UseShellExecute = True
                     endpinfo_cmd1.CreateNoWindow = True
@@ -220,19 +218,19 @@ Partial Public Class Form1
 
                 End If
 
-                If IO.Directory.Exists(TxtFolderNametoguChange) And IO.Directory.Exists(topat1) = False Then
+                If IO.Directory.Exists(SnapShotPath) And IO.Directory.Exists(LockedSnapShotPath) = False Then
 
                     Label_INFO.Text = "Modify Snap Shot : " & TargetPcComputerName
 
 
-                    Dim _1selcomand2 As String = "/c ren " & Chr(34) & TxtFolderNametoguChange & Chr(34) & " " & SnapShotname_onchange
+                    Dim renFolder As String = "/c ren " & Chr(34) & SnapShotPath & Chr(34) & " " & SnapShotname_onchange
 
                     endpinfo_cmd1.UseShellExecute = True
                     endpinfo_cmd1.CreateNoWindow = True
                     endpinfo_cmd1.WindowStyle = ProcessWindowStyle.Hidden
                     endpinfo_cmd1.FileName = "cmd.exe"
                     endpinfo_cmd1.Verb = "runas"
-                    endpinfo_cmd1.Arguments = _1selcomand2
+                    endpinfo_cmd1.Arguments = renFolder
                     exep_cmd1.StartInfo = endpinfo_cmd1
                     exep_cmd1.Start()
                     While Not exep_cmd1.HasExited
@@ -253,11 +251,11 @@ Partial Public Class Form1
         LoopTimer1.Stop()
         Label_INFO.Text = "폴더 암호화 attrib : " & TargetPcComputerName
 
-        Dim none_update_1st As Boolean = False
+        Dim SnapShotCopied As Boolean = False
         Robocopy_MAXAGE = Date.Today.ToString("yyyyMMdd")
 
         For File_Copy_now = 0 To TargetReadTxtcount - 10 Step 10
-            none_update_1st = False
+            SnapShotCopied = False
 
             TargetPcComputerName = array(File_Copy_now + 1)
             TargetPcFolderName = array(File_Copy_now + 4)
@@ -268,13 +266,13 @@ Partial Public Class Form1
 
             If TargetShareFolder = "True" Then
 
-                Dim SnapShotname_onchange As String = array(File_Copy_now + 6)
+                Dim MyFolderNum As String = array(File_Copy_now + 6)
 
-                If SnapShotname_onchange = "1" Then
+                If MyFolderNum = "1" Then
                     MySaveFolder = MySaveFolderTarGet(1)
-                ElseIf SnapShotname_onchange = "2" Then
+                ElseIf MyFolderNum = "2" Then
                     MySaveFolder = MySaveFolderTarGet(2)
-                ElseIf SnapShotname_onchange = "3" Then
+                ElseIf MyFolderNum = "3" Then
                     MySaveFolder = MySaveFolderTarGet(3)
                 Else
                     MySaveFolder = MySaveFolderTarGet(1)
@@ -284,33 +282,32 @@ Partial Public Class Form1
                 Dim endpinfo_cmd1 As New ProcessStartInfo
 
                 SnapShotDate = TargetPcComputerName & "_SNAP.TXT"
-                Dim TxtFolderNametoguChange As String = MySaveFolder & "\" & TargetPcComputerName & "\SNAPSHOT"
-                Dim TxtFolderNameTarGet As String = "SNAPSHOT"
-                Dim topat1 As String = MySaveFolder & "\" & TargetPcComputerName & "\SNAPSHOT" & MyPWreName
-                Dim SnapShotname_onchange1 As String = "SNAPSHOT" & MyPWreName
-                Dim MyGup As String = "$"
+                Dim SnapShotPath As String = MySaveFolder & "\" & TargetPcComputerName & "\SNAPSHOT"
+                Dim LockedSnapShotPath As String = MySaveFolder & "\" & TargetPcComputerName & "\SNAPSHOT" & MyPWreName
+                Dim SnapShotname_onchange As String = "SNAPSHOT" & MyPWreName
+                Dim MyHiddenShare As String = "$"
                 If Not array(File_Copy_now) = "" Then
-                    MyGup = ""
+                    MyHiddenShare = ""
                 End If
 
                 If Not IO.File.Exists(MyFolderPath & "\" & SnapShotDate) Then
 
-                    If Not IO.Directory.Exists(TxtFolderNametoguChange) Then
+                    If Not IO.Directory.Exists(SnapShotPath) Then
                         Label_INFO.Text = "First Snap Shot : " & TargetPcComputerName
                     End If
 
-                    If IO.Directory.Exists(TxtFolderNametoguChange) And IO.Directory.Exists(topat1) = False Then
+                    If IO.Directory.Exists(SnapShotPath) And IO.Directory.Exists(LockedSnapShotPath) = False Then
 
                         Label_INFO.Text = "Modify Snap Shot : " & TargetPcComputerName
 
-                        Dim _1selcomand2 As String = "/c ren " & Chr(34) & TxtFolderNametoguChange & Chr(34) & " " & SnapShotname_onchange1
+                        Dim renFolder As String = "/c ren " & Chr(34) & SnapShotPath & Chr(34) & " " & SnapShotname_onchange
 
                         endpinfo_cmd1.UseShellExecute = True
                         endpinfo_cmd1.CreateNoWindow = True
                         endpinfo_cmd1.WindowStyle = ProcessWindowStyle.Hidden
                         endpinfo_cmd1.FileName = "cmd.exe"
                         endpinfo_cmd1.Verb = "runas"
-                        endpinfo_cmd1.Arguments = _1selcomand2
+                        endpinfo_cmd1.Arguments = renFolder
                         exep_cmd1.StartInfo = endpinfo_cmd1
                         exep_cmd1.Start()
                         While Not exep_cmd1.HasExited
@@ -319,11 +316,11 @@ Partial Public Class Form1
 
                     End If
 
-                    If IO.Directory.Exists(TxtFolderNametoguChange) And IO.Directory.Exists(topat1) Then
+                    If IO.Directory.Exists(SnapShotPath) And IO.Directory.Exists(LockedSnapShotPath) Then
 
                         Label_INFO.Text = "Clean Snap Shot : " & TargetPcComputerName
 
-                        Dim delFolder As String = "/c rd " & Chr(34) & TxtFolderNametoguChange & Chr(34) & " /s /q"
+                        Dim delFolder As String = "/c rd " & Chr(34) & SnapShotPath & Chr(34) & " /s /q"
 
                         endpinfo_cmd1.UseShellExecute = True
                         endpinfo_cmd1.CreateNoWindow = True
@@ -341,13 +338,13 @@ Partial Public Class Form1
 
                     'foldercopy
                     TextBox_log.AppendText(vbCrLf & DateTime.Now.ToString("HH:mm:ss") & " ▶ " & TargetPcComputerName & "의SanpShop 복사시작")
-                    Dim _1selcomand As String = "/c robocopy.exe " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & MyGup & Chr(34) & " " & Chr(34) & MySaveFolder & "\" & TargetPcComputerName & "\" & SnapShotname_onchange1 & Chr(34) & " *.* /MIR /E /MT:128 /R:1 /W:1"
+                    Dim _copySnapShot As String = "/c robocopy.exe " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & MyHiddenShare & Chr(34) & " " & Chr(34) & MySaveFolder & "\" & TargetPcComputerName & "\" & SnapShotname_onchange & Chr(34) & " *.* /MIR /E /MT:128 /R:1 /W:1"
                     endpinfo_cmd1.UseShellExecute = True
                     endpinfo_cmd1.CreateNoWindow = True
                     endpinfo_cmd1.WindowStyle = ProcessWindowStyle.Hidden
                     endpinfo_cmd1.FileName = "cmd.exe"
                     endpinfo_cmd1.Verb = "runas"
-                    endpinfo_cmd1.Arguments = _1selcomand
+                    endpinfo_cmd1.Arguments = _copySnapShot
                     exep_cmd1.StartInfo = endpinfo_cmd1
                     exep_cmd1.Start()
                     While Not exep_cmd1.HasExited
@@ -357,22 +354,22 @@ Partial Public Class Form1
                     'attribstep
 
                     Label_INFO.Text = "Modify permissions : " & TargetPcComputerName
-                    Dim _1selcomand1 As String = "/c attrib +r " & Chr(34) & MySaveFolder & "\" & TargetPcComputerName & "\" & SnapShotname_onchange1 & Chr(34) & " /S /D"
+                    Dim _attribSnapShot As String = "/c attrib +r " & Chr(34) & MySaveFolder & "\" & TargetPcComputerName & "\" & SnapShotname_onchange & Chr(34) & " /S /D"
                     endpinfo_cmd1.UseShellExecute = True
                     endpinfo_cmd1.CreateNoWindow = True
                     endpinfo_cmd1.WindowStyle = ProcessWindowStyle.Hidden
                     endpinfo_cmd1.FileName = "cmd.exe"
                     endpinfo_cmd1.Verb = "runas"
-                    endpinfo_cmd1.Arguments = _1selcomand1
+                    endpinfo_cmd1.Arguments = _attribSnapShot
                     exep_cmd1.StartInfo = endpinfo_cmd1
                     exep_cmd1.Start()
                     While Not exep_cmd1.HasExited
                         Delay(1)
                     End While
-                    none_update_1st = True
+                    SnapShotCopied = True
                 End If
 
-                If none_update_1st = True Then
+                If SnapShotCopied = True Then
 
                     Try
                         Dim DAT_IN_SNAPSHOT As StreamWriter = New StreamWriter(MyFolderPath & "\" & SnapShotDate, True)
@@ -402,8 +399,6 @@ Partial Public Class Form1
 
             Dim ArrayINI() As String = IO.File.ReadAllLines(MyINIFileFolderPath)
 
-            Dim cycount As Integer = 0
-
             For File_Copy_now = 0 To TargetReadTxtcount - 10 Step 10
 
                 If Not ArrayINI(CInt(File_Copy_now / 10)) = "" Then array(File_Copy_now + 6) = ArrayINI(CInt(File_Copy_now / 10))
@@ -416,35 +411,33 @@ Partial Public Class Form1
 
                 If TargetShareFolder = "True" Then
 
-                    Dim SnapShotname_onchange As String = array(File_Copy_now + 6)
+                    Dim MyFolderNum As String = array(File_Copy_now + 6)
 
-                    If SnapShotname_onchange = "1" Then
+                    If MyFolderNum = "1" Then
                         MySaveFolder = MySaveFolderTarGet(1)
-                    ElseIf SnapShotname_onchange = "2" Then
+                    ElseIf MyFolderNum = "2" Then
                         MySaveFolder = MySaveFolderTarGet(2)
-                    ElseIf SnapShotname_onchange = "3" Then
+                    ElseIf MyFolderNum = "3" Then
                         MySaveFolder = MySaveFolderTarGet(3)
                     Else
                         MySaveFolder = MySaveFolderTarGet(1)
                     End If
 
-                    Dim MyGup As String = "$"
+                    Dim MyHiddenShare As String = "$"
                     If Not array(File_Copy_now) = "" Then
-                        MyGup = ""
+                        MyHiddenShare = ""
                     End If
 
                     If Not IO.Directory.Exists(MySaveFolder & "\" & TargetPcComputerName & "\UPDATE\" & Robocopy_MAXAGE) Then
-                        Dim DirectoryInfom As DirectoryInfo
-                        DirectoryInfom = New DirectoryInfo(MySaveFolder & "\" & TargetPcComputerName & "\UPDATE\" & Robocopy_MAXAGE)
-                        DirectoryInfom.Create()
+                        IO.Directory.CreateDirectory(MySaveFolder & "\" & TargetPcComputerName & "\UPDATE\" & Robocopy_MAXAGE)
                     End If
 
                     Dim exep_cmd As New Process
                     Dim endpinfo_cmd As New ProcessStartInfo
 
-                    Dim mySFolder As String = Chr(34) & "$RECYCLE.BIN" & Chr(34) & " " & Chr(34) & "*.svn" & Chr(34) & " " & Chr(34) & "sitefinity.log" & Chr(34) & " " & Chr(34) & "Thumbs.db" & Chr(34) & " " & Chr(34) & "*.dwl" & Chr(34) & " " & Chr(34) & "*.dwl2" & Chr(34) & " " & Chr(34) & "*.pdd" & Chr(34) & " " & Chr(34) & "*.tmp" & Chr(34) & " " & Chr(34) & "~$*.*" & Chr(34) & " " & Chr(34) & "*.lck" & Chr(34)
-                    Dim mySdir As String = Chr(34) & "#recycle" & Chr(34) & " " & Chr(34) & "App_Data/Search" & Chr(34)
-                    Dim _copyUpdate As String = "/c robocopy.exe " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & MyGup & Chr(34) & " " & Chr(34) & MySaveFolder & "\" & TargetPcComputerName & "\UPDATE\" & Robocopy_MAXAGE & Chr(34) & " *.* " & "/MOT:" & Robocopy_MOT & Robocopy_MAXLAD_MAXAGE & Robocopy_MAXAGE & " /S /NDL /NC /NP /R:1 /W:1 /XF file " & mySFolder & " /XD dirs " & mySdir
+                    Dim mySkipFile As String = Chr(34) & "$RECYCLE.BIN" & Chr(34) & " " & Chr(34) & "*.svn" & Chr(34) & " " & Chr(34) & "sitefinity.log" & Chr(34) & " " & Chr(34) & "Thumbs.db" & Chr(34) & " " & Chr(34) & "*.dwl" & Chr(34) & " " & Chr(34) & "*.dwl2" & Chr(34) & " " & Chr(34) & "*.pdd" & Chr(34) & " " & Chr(34) & "*.tmp" & Chr(34) & " " & Chr(34) & "~$*.*" & Chr(34) & " " & Chr(34) & "*.lck" & Chr(34)
+                    Dim mySkipDir As String = Chr(34) & "#recycle" & Chr(34) & " " & Chr(34) & "App_Data/Search" & Chr(34)
+                    Dim _copyUpdate As String = "/c robocopy.exe " & Chr(34) & "\\" & TargetPcComputerName & "\" & TargetPcFolderName & MyHiddenShare & Chr(34) & " " & Chr(34) & MySaveFolder & "\" & TargetPcComputerName & "\UPDATE\" & Robocopy_MAXAGE & Chr(34) & " *.* " & "/MOT:" & Robocopy_MOT & Robocopy_MAXLAD_MAXAGE & Robocopy_MAXAGE & " /S /NDL /NC /NP /R:1 /W:1 /XF file " & mySkipFile & " /XD dirs " & mySkipDir
 
                     endpinfo_cmd.UseShellExecute = True
                     endpinfo_cmd.CreateNoWindow = True
