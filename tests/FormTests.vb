@@ -34,12 +34,12 @@ Public Class FormTests
         Directory.Delete(Work, True)
     End Sub
 
-    ' ini.txt as Label_save_box2 writes it: code, save folders 1-3, their count, then J5's settings.
+    ' ini.txt as Label_save_box2 writes it: code, save folders 1-3, their count, then the detailed settings (MOT, MAXLAD or MAXAGE, wait).
     Private Sub Ini(Optional count As Integer = 1)
         File.WriteAllLines(Server & "\ini.txt", New String() {"1234", "save1", "save2", "", count, "10", " /MAXLAD:", "1"})
     End Sub
 
-    ' A client file (JOBS.md J2) for a plain share "data"; with files, the share itself.
+    ' A client file for a plain share "data"; with files, the share itself.
     Private Function Client(pc As String, ParamArray files() As String) As String
         File.WriteAllLines(Path.Combine(Server & "\Client", pc & ".txt"), {"1", pc, "", "", "data", "", "1", "True", "", ""})
         Dim share As String = Path.Combine("network", pc, "data")
